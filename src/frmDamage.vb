@@ -199,6 +199,7 @@ Public Class frmDamage
             Case Else
                 lblOffRange.Enabled = True
                 txtOffLow.Enabled = True
+                lblOffRangeDash.Enabled = True
                 txtOffHigh.Enabled = True
         End Select
 
@@ -605,8 +606,8 @@ Public Class frmDamage
             cr = cr2 + oavoicrdam
 
             ' Example: damage 2-16 (average 9), threat 19 (chance 0.10), modifier 2, no bonuses,
-            ' weaponbon 1 gives 0.85 * 9 + 0.10 * 18 = 9.45, shown as 9.5. Round uses Math.Round's
-            ' default midpoint-to-even rule.
+            ' weaponbon 1 gives 0.85 * 9 + 0.10 * 18 = 9.45, which as a Double is 9.4499..., shown
+            ' as 9.4. Round uses Math.Round's default midpoint-to-even rule.
             txtResult.Text = CStr(Round(cr, 1))
 
             'so if ANY field is left empty

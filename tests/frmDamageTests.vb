@@ -48,6 +48,13 @@ Public Class frmDamageTests
         Return Armed(0, False, "2", "16", "19", "2")
     End Function
 
+    ' Result for a single lightsaber with crit modifier 2 and no choice but those named.
+    Private Shared Function SingleSaber(ByVal kotorII As Boolean, ByVal low As String, ByVal high As String, ByVal threat As String, ByVal special As String, Optional ByVal saberForm As String = Nothing) As String
+        Using f As frmDamage = Armed(0, kotorII, low, high, threat, "2")
+            Return Calculate(f, special, saberForm)
+        End Using
+    End Function
+
     ' Name, enabled, text, check and selected index of every control, to compare two forms.
     Private Shared Function State(ByVal parent As Control) As String
         Dim s As String = ""
@@ -80,9 +87,7 @@ Public Class frmDamageTests
     <Fact>
     Public Sub CalculateShowsTheWorkedExample()
         ' 0.85 * 9 + 0.10 * 2 * 9 = 9.45, a Double just under it, rounded to 9.4.
-        Using f As frmDamage = WorkedExample()
-            Assert.Equal("9.4", Calculate(f, "none"))
-        End Using
+        Assert.Equal("9.4", SingleSaber(False, "2", "16", "19", "none"))
     End Sub
 
     <Fact>
@@ -254,37 +259,23 @@ Public Class frmDamageTests
             Assert.Equal("10.8", Calculate(f, "Master Critical Strike"))
         End Using
         ' Soresu at threat 20 keeps its floor of 0.05: 0.90 * 9 + 0.05 * 18 = 9.
-        Using f As frmDamage = Armed(0, True, "2", "16", "20", "2")
-            Assert.Equal("9", Calculate(f, "none", "Soresu"))
-        End Using
+        Assert.Equal("9", SingleSaber(True, "2", "16", "20", "none", "Soresu"))
         ' Ataru, threat 19: 0.15; 0.80 * 9 + 0.15 * 18 = 9.9.
-        Using f As frmDamage = Armed(0, True, "2", "16", "19", "2")
-            Assert.Equal("9.9", Calculate(f, "none", "Ataru"))
-        End Using
+        Assert.Equal("9.9", SingleSaber(True, "2", "16", "19", "none", "Ataru"))
     End Sub
 
     <Fact>
     Public Sub DamageBonusRules()
         ' Power Attack in Kotor I: 6 + 10 = 16; 0.85 * 16 + 0.10 * 2 * 16 = 16.8.
-        Using f As frmDamage = Armed(0, False, "4", "8", "19", "2")
-            Assert.Equal("16.8", Calculate(f, "Master Power Attack"))
-        End Using
+        Assert.Equal("16.8", SingleSaber(False, "4", "8", "19", "Master Power Attack"))
         ' In Kotor II: 6 + 12 = 18, modifier 3; 0.85 * 18 + 0.10 * 3 * 18 = 20.7.
-        Using f As frmDamage = Armed(0, True, "4", "8", "19", "2")
-            Assert.Equal("20.7", Calculate(f, "Master Power Attack", "other"))
-        End Using
+        Assert.Equal("20.7", SingleSaber(True, "4", "8", "19", "Master Power Attack", "other"))
         ' Force Jump: 6 + 4 = 10; 0.85 * 10 + 0.10 * 20 = 10.5.
-        Using f As frmDamage = Armed(0, False, "4", "8", "19", "2")
-            Assert.Equal("10.5", Calculate(f, "Master Force Jump"))
-        End Using
+        Assert.Equal("10.5", SingleSaber(False, "4", "8", "19", "Master Force Jump"))
         ' Makashi: 9 + 3 = 12; 0.85 * 12 + 0.10 * 24 = 12.6.
-        Using f As frmDamage = Armed(0, True, "2", "16", "19", "2")
-            Assert.Equal("12.6", Calculate(f, "none", "Makashi"))
-        End Using
+        Assert.Equal("12.6", SingleSaber(True, "2", "16", "19", "none", "Makashi"))
         ' Shien: modifier 3; 0.85 * 6 + 0.10 * 18 = 6.9.
-        Using f As frmDamage = Armed(0, True, "4", "8", "19", "2")
-            Assert.Equal("6.9", Calculate(f, "none", "Shien"))
-        End Using
+        Assert.Equal("6.9", SingleSaber(True, "4", "8", "19", "none", "Shien"))
     End Sub
 
     <Fact>

@@ -8,7 +8,8 @@ Public Class frmDamage
     'massive criticals.
     Private Sub radMainMassCritNo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radMainMassCritNo.CheckedChanged
 
-        ' Clearing and disabling the range lets the Calculate check skip it and leaves mdam at 0.
+        ' Clearing and disabling the range lets the Calculate check skip it and leaves mmassavdam
+        ' at 0.
         If radMainMassCritNo.Checked = True Then
 
             lblMainMassCritRange.Enabled = False
@@ -271,13 +272,13 @@ Public Class frmDamage
             ' INITIALISING VARIABLES
 
             ' averages and abilities
-            Dim mavefac, avemacritdam, masdam, maccut, mafoffdam, avemafdam As Double
+            Dim mthreatchance, mcritchance, mmasslow, mnocritchance, mafoffdam, avemafdam As Double
 
-            Dim abilitybon, formbon, massdam, sneakdam, weaponbon As Integer
+            Dim abilitybon, formbon, mmasshigh, sneaklevel, attacksperround As Integer
 
             'mainhand variables
-            Dim mievecri, mievdam, mlow, mhigh As Integer
-            Dim mavdam, mdam, cr, cr2 As Double
+            Dim mcritmod, mthreat, mlow, mhigh As Integer
+            Dim mavdam, mmassavdam, cr, mhanddam As Double
 
             'off hand variables
             Dim oihold As Object
@@ -291,12 +292,12 @@ Public Class frmDamage
             formbon = 0
 
             'mainhand data
-            mievecri = CInt(txtMainCritMod.Text)
+            mcritmod = CInt(txtMainCritMod.Text)
 
-            mievdam = CInt(txtMainThreat.Text)
+            mthreat = CInt(txtMainThreat.Text)
             ' Chance that the d20 roll lands in the threat range from the entered value up to 20.
             ' Example: 19 gives (20 - 18) / 20 = 0.10, and 20 gives 0.05.
-            mavefac = (20 - ((mievdam) - 1)) / 20
+            mthreatchance = (20 - ((mthreat) - 1)) / 20
 
             'average damage of the main hand weapon
             mlow = CInt(txtMainLow.Text)
@@ -304,14 +305,14 @@ Public Class frmDamage
             ' Midpoint of the range. Example: 2-16 gives 7 + 2 = 9.
             mavdam = ((mhigh - mlow) / 2) + mlow
 
-            masdam = 0
-            maccut = 0
+            mmasslow = 0
+            mnocritchance = 0
 
-            avemacritdam = 0
-            massdam = 0
-            sneakdam = 0
+            mcritchance = 0
+            mmasshigh = 0
+            sneaklevel = 0
 
-            mdam = 0
+            mmassavdam = 0
 
             ' offhand data
             oihold = 0
@@ -324,14 +325,14 @@ Public Class frmDamage
 
             oicrdam = 0
 
-            ' weaponbon starts at 1 and counts attacks per round. Master Speed adds 2, and Juyo,
-            ' Rapid Shot and Flurry add 1 each. It multiplies only the main hand term.
-            weaponbon = 1
+            ' attacksperround starts at 1. Master Speed adds 2, and Juyo, Rapid Shot and Flurry add 1
+            ' each. It multiplies only the main hand term.
+            attacksperround = 1
 
             ' output variables 
             mafoffdam = 0
             cr = 0
-            cr2 = 0
+            mhanddam = 0
             oavoicrdam = 0
 
             'DETERMINATION OF AVERAGES AND ABILITIES
@@ -343,9 +344,9 @@ Public Class frmDamage
                         ' Keen doubles the base chance, and Critical Strike or Sniper Shot adds
                         ' four times the base. Example: threat 19 gives 0.10, 0.20 with keen, and
                         ' 0.50 with keen plus either attack.
-                        avemacritdam = 4 * mavefac + mavefac
+                        mcritchance = 4 * mthreatchance + mthreatchance
                     Case Else
-                        avemacritdam = mavefac + mavefac
+                        mcritchance = mthreatchance + mthreatchance
                 End Select
                 ' Soresu and Ataru overwrite the value set above, shifting the chance by 0.05 down
                 ' or up.
@@ -353,16 +354,16 @@ Public Class frmDamage
                     Case "Soresu" 'confirmed
                         Select Case cboSpecialAttack.Text
                             Case "Master Critical Strike" 'confirmed
-                                avemacritdam = 4 * mavefac + mavefac - 0.05
+                                mcritchance = 4 * mthreatchance + mthreatchance - 0.05
                             Case Else
-                                avemacritdam = mavefac + mavefac - 0.05
+                                mcritchance = mthreatchance + mthreatchance - 0.05
                         End Select
                     Case "Ataru" 'confirmed
                         Select Case cboSpecialAttack.Text
                             Case "Master Critical Strike" 'confirmed
-                                avemacritdam = 4 * mavefac + mavefac + 0.05
+                                mcritchance = 4 * mthreatchance + mthreatchance + 0.05
                             Case Else
-                                avemacritdam = mavefac + mavefac + 0.05
+                                mcritchance = mthreatchance + mthreatchance + 0.05
 
                         End Select
 
@@ -372,37 +373,37 @@ Public Class frmDamage
             If radMainKeenNo.Checked = True Then
                 Select Case (cboSpecialAttack.Text)
                     Case "Master Critical Strike" 'confirmed
-                        avemacritdam = 4 * mavefac
+                        mcritchance = 4 * mthreatchance
                     Case "Master Sniper Shot" 'confirmed
-                        avemacritdam = 4 * mavefac
+                        mcritchance = 4 * mthreatchance
 
                     Case Else
-                        avemacritdam = mavefac
+                        mcritchance = mthreatchance
                 End Select
                 Select Case (cboSaberForm.Text)
                     Case "Soresu" 'confirmed
                         Select Case cboSpecialAttack.Text
                             Case "Master Critical Strike" 'confirmed
-                                avemacritdam = 4 * mavefac - 0.05
+                                mcritchance = 4 * mthreatchance - 0.05
                             Case Else
-                                avemacritdam = mavefac - 0.05
+                                mcritchance = mthreatchance - 0.05
                                 ' With a threat of 20, 0.05 - 0.05 is exactly 0, so the chance is
                                 ' put back to 0.05 and never drops to zero.
-                                If avemacritdam = 0 Then avemacritdam = avemacritdam + 0.05
+                                If mcritchance = 0 Then mcritchance = mcritchance + 0.05
                         End Select
                     Case "Ataru" 'confirmed
                         Select Case cboSpecialAttack.Text
                             Case "Master Critical Strike" 'confirmed
-                                avemacritdam = 4 * mavefac + 0.05
+                                mcritchance = 4 * mthreatchance + 0.05
                             Case Else
-                                avemacritdam = mavefac + 0.05
+                                mcritchance = mthreatchance + 0.05
 
                         End Select
 
                 End Select
             End If
             'average chance of a main hand critical wich indeed isn't a critical
-            maccut = 0.95 - avemacritdam
+            mnocritchance = 0.95 - mcritchance
 
             ' average chance of anoffhand critical 
             Select Case cboWeaponType.SelectedIndex
@@ -466,7 +467,7 @@ Public Class frmDamage
                 ' at 0.95. That offhand result is discarded further down.
                 Case 2, 7
                     ' a double bladed weapon uses the main hand critical chance for both ends
-                    avemafdam = avemacritdam
+                    avemafdam = mcritchance
 
             End Select
 
@@ -475,14 +476,14 @@ Public Class frmDamage
 
             ' main hand massive criticals
             If radMainMassCritYes.Checked = True Then
-                masdam = CInt(txtMainMassCritLow.Text)
-                massdam = CInt(txtMainMassCritHigh.Text)
+                mmasslow = CInt(txtMainMassCritLow.Text)
+                mmasshigh = CInt(txtMainMassCritHigh.Text)
                 ' Midpoint of the massive critical range. Example: 1-8 gives 4.5. It is added once
                 ' per critical, not multiplied.
-                mdam = ((massdam - masdam) / 2) + masdam
+                mmassavdam = ((mmasshigh - mmasslow) / 2) + mmasslow
 
-                If masdam = massdam Then
-                    mdam = massdam
+                If mmasslow = mmasshigh Then
+                    mmassavdam = mmasshigh
                 End If
             End If
 
@@ -502,7 +503,7 @@ Public Class frmDamage
 
                 Case 2, 7
                     ' if main hand critical then offhand critical does mainhand critical damage
-                    oicrdam = mdam
+                    oicrdam = mmassavdam
             End Select
 
             ' makashi
@@ -522,13 +523,13 @@ Public Class frmDamage
             If cboSaberForm.Text = "Shien" Then
                 ' Shien raises the crit multiplier by 1, and KotOR II Power Attack or Blast by
                 ' another 1.
-                mievecri = mievecri + 1
+                mcritmod = mcritmod + 1
             End If
 
             If radKotorII.Checked = True Then
                 Select Case cboSpecialAttack.Text
                     Case "Master Power Attack", "Master Power Blast"
-                        mievecri = mievecri + 1
+                        mcritmod = mcritmod + 1
                 End Select
             End If
             'offhand crit modifier
@@ -546,36 +547,36 @@ Public Class frmDamage
                         End Select
                     End If
                 Case 2, 7
-                    ' This copies mievecri after the Shien and KotOR II bumps above, so for
+                    ' This copies mcritmod after the Shien and KotOR II bumps above, so for
                     ' double-bladed types those steps must stay before this line.
-                    oighost = mievecri
+                    oighost = mcritmod
 
             End Select
 
             ' master speed
             If radMstSpeedYes.Checked Then
-                weaponbon = weaponbon + 2
+                attacksperround = attacksperround + 2
             End If
 
             'juyo
             If cboSaberForm.Text = "Juyo" Then
-                weaponbon = weaponbon + 1
+                attacksperround = attacksperround + 1
             End If
 
             'master rapid shot
             If cboSpecialAttack.Text = "Master Rapid Shot" Then
-                weaponbon = weaponbon + 1
+                attacksperround = attacksperround + 1
             End If
 
             'master flurry
             If cboSpecialAttack.Text = "Master Flurry" Then
-                weaponbon = weaponbon + 1
+                attacksperround = attacksperround + 1
             End If
             ' master sneak attack
             If radSneakYes.Checked = True Then
-                sneakdam = CInt(txtSneak.Text)
+                sneaklevel = CInt(txtSneak.Text)
                 ' 3.5 damage per sneak level. Example: level 4 gives 14, added to each hand.
-                cr = 3.5 * sneakdam
+                cr = 3.5 * sneaklevel
             End If
             'offhand is only of the right type if all controls are enabled,
             'so no check for their getting calc'd in whatever wepon type
@@ -590,12 +591,12 @@ Public Class frmDamage
             End Select
 
             ' bellow: mainhanddamage
-            cr2 = weaponbon * (maccut * (mavdam + abilitybon + formbon) + avemacritdam * (mievecri * (mavdam + abilitybon + formbon) + mdam) + cr)
+            mhanddam = attacksperround * (mnocritchance * (mavdam + abilitybon + formbon) + mcritchance * (mcritmod * (mavdam + abilitybon + formbon) + mmassavdam) + cr)
 
             'offhand damage
             oavoicrdam = mafoffdam * (oicritmoddiff + abilitybon + formbon) + avemafdam * (oighost * (oicritmoddiff + abilitybon + formbon) + oicrdam) + cr
             ' Single-weapon types drop the offhand result, including its copy of the sneak damage,
-            ' so sneak is then counted only once, inside cr2.
+            ' so sneak is then counted only once, inside mhanddam.
             Select Case cboWeaponType.SelectedIndex
                 ' no offhand...:
                 Case 0, 5, 8, 10
@@ -603,11 +604,11 @@ Public Class frmDamage
             End Select
 
             'Totaldamage = first wepon + second weapon.  
-            cr = cr2 + oavoicrdam
+            cr = mhanddam + oavoicrdam
 
             ' Example: damage 2-16 (average 9), threat 19 (chance 0.10), modifier 2, no bonuses,
-            ' weaponbon 1 gives 0.85 * 9 + 0.10 * 18 = 9.45, which as a Double is 9.4499..., shown
-            ' as 9.4. Round uses Math.Round's default midpoint-to-even rule.
+            ' attacksperround 1 gives 0.85 * 9 + 0.10 * 18 = 9.45, which as a Double is 9.4499...,
+            ' shown as 9.4. Round uses Math.Round's default midpoint-to-even rule.
             txtResult.Text = CStr(Round(cr, 1))
 
             'so if ANY field is left empty

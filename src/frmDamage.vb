@@ -24,8 +24,8 @@ Public Class frmDamage
 
 
     ''' <summary>
-    ''' Offhand twin of the main hand handler. With the boxes disabled, oicrdam stays 0 for offhand
-    ''' types.
+    ''' Offhand twin of the main hand handler. With the boxes disabled, omassavdam stays 0 for
+    ''' offhand types.
     ''' </summary>
     Private Sub radOffMassCritNo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radOffMassCritNo.CheckedChanged
 
@@ -272,7 +272,7 @@ Public Class frmDamage
             ' INITIALISING VARIABLES
 
             ' averages and abilities
-            Dim mthreatchance, mcritchance, mmasslow, mnocritchance, mafoffdam, avemafdam As Double
+            Dim mthreatchance, mcritchance, mmasslow, mnocritchance, onocritchance, ocritchance As Double
 
             Dim abilitybon, formbon, mmasshigh, sneaklevel, attacksperround As Integer
 
@@ -281,9 +281,9 @@ Public Class frmDamage
             Dim mavdam, mmassavdam, cr, mhanddam As Double
 
             'off hand variables
-            Dim oihold As Object
-            Dim oiavdam, oicrdam, oavoicrdam, oicritmoddiff As Double
-            Dim oicritdiff, oimievecritdamdiff, oimievdam, oimievcritdam, oighost As Integer
+            Dim othreat As Object
+            Dim othreatchance, omassavdam, ohanddam, oavdam As Double
+            Dim ohigh, olow, omasslow, omasshigh, ocritmod As Integer
 
             ' initialising DATA
 
@@ -315,25 +315,25 @@ Public Class frmDamage
             mmassavdam = 0
 
             ' offhand data
-            oihold = 0
-            oiavdam = 0
-            oighost = 0
+            othreat = 0
+            othreatchance = 0
+            ocritmod = 0
 
-            oicritmoddiff = 0
-            oimievecritdamdiff = 0
-            avemafdam = 0
+            oavdam = 0
+            olow = 0
+            ocritchance = 0
 
-            oicrdam = 0
+            omassavdam = 0
 
             ' attacksperround starts at 1. Master Speed adds 2, and Juyo, Rapid Shot and Flurry add 1
             ' each. It multiplies only the main hand term.
             attacksperround = 1
 
             ' output variables 
-            mafoffdam = 0
+            onocritchance = 0
             cr = 0
             mhanddam = 0
-            oavoicrdam = 0
+            ohanddam = 0
 
             'DETERMINATION OF AVERAGES AND ABILITIES
             'average chance of a main hand critical
@@ -408,29 +408,29 @@ Public Class frmDamage
             ' average chance of anoffhand critical 
             Select Case cboWeaponType.SelectedIndex
                 Case 1, 3, 4, 6, 9
-                    oihold = CInt(txtOffThreat.Text)
-                    oiavdam = ((20 - ((oihold) - 1)) / 20)
+                    othreat = CInt(txtOffThreat.Text)
+                    othreatchance = ((20 - ((othreat) - 1)) / 20)
                     If radOffKeenYes.Checked = True Then
                         Select Case (cboSpecialAttack.Text)
                             Case "Master Critical Strike", "Master Sniper Shot" 'confirmed
-                                avemafdam = 4 * oiavdam + oiavdam
+                                ocritchance = 4 * othreatchance + othreatchance
                             Case Else ' confirmed
-                                avemafdam = oiavdam + oiavdam
+                                ocritchance = othreatchance + othreatchance
                         End Select
                         Select Case cboSaberForm.Text
                             Case "Soresu" 'confirmed
                                 Select Case cboSpecialAttack.Text
                                     Case "Master Critical Strike" 'confirmed
-                                        avemafdam = 4 * oiavdam + oiavdam - 0.05
+                                        ocritchance = 4 * othreatchance + othreatchance - 0.05
                                     Case Else
-                                        avemafdam = oiavdam + oiavdam - 0.05
+                                        ocritchance = othreatchance + othreatchance - 0.05
                                 End Select
                             Case "Ataru" 'confirmed
                                 Select Case cboSpecialAttack.Text
                                     Case "Master Critical Strike" 'confirmed
-                                        avemafdam = 4 * oiavdam + oiavdam + 0.05
+                                        ocritchance = 4 * othreatchance + othreatchance + 0.05
                                     Case Else
-                                        avemafdam = oiavdam + oiavdam + 0.05
+                                        ocritchance = othreatchance + othreatchance + 0.05
                                 End Select
                         End Select
                     End If
@@ -438,41 +438,41 @@ Public Class frmDamage
                     If radOffKeenNo.Checked = True Then
                         Select Case (cboSpecialAttack.Text)
                             Case "Master Critical Strike", "Master Sniper Shot" 'confirmed
-                                avemafdam = 4 * oiavdam
+                                ocritchance = 4 * othreatchance
                             Case Else ' confirmed
-                                avemafdam = oiavdam
+                                ocritchance = othreatchance
                         End Select
                         Select Case (cboSaberForm.Text)
                             Case "Soresu" 'confirmed
                                 Select Case (cboSpecialAttack.Text)
                                     Case "Master Critical Strike" 'confirmed
-                                        avemafdam = 4 * oiavdam - 0.05
+                                        ocritchance = 4 * othreatchance - 0.05
                                     Case Else
-                                        avemafdam = oiavdam - 0.05
+                                        ocritchance = othreatchance - 0.05
                                         ' Same floor as for the main hand, for an offhand threat
                                         ' of 20.
-                                        If avemafdam = 0 Then avemafdam = avemafdam + 0.05
+                                        If ocritchance = 0 Then ocritchance = ocritchance + 0.05
                                 End Select
                             Case "Ataru" 'confirmed
                                 Select Case cboSpecialAttack.Text
                                     Case "Master Critical Strike" 'confirmed
-                                        avemafdam = 4 * oiavdam + 0.05
+                                        ocritchance = 4 * othreatchance + 0.05
                                     Case Else
-                                        avemafdam = oiavdam + 0.05
+                                        ocritchance = othreatchance + 0.05
                                 End Select
 
                         End Select
                     End If
-                ' For single-weapon types avemafdam stays 0, which leaves the non-critical chance
+                ' For single-weapon types ocritchance stays 0, which leaves the non-critical chance
                 ' at 0.95. That offhand result is discarded further down.
                 Case 2, 7
                     ' a double bladed weapon uses the main hand critical chance for both ends
-                    avemafdam = mcritchance
+                    ocritchance = mcritchance
 
             End Select
 
             'average chance of an off hand critical wich indeed isn't a critical
-            mafoffdam = 0.95 - avemafdam
+            onocritchance = 0.95 - ocritchance
 
             ' main hand massive criticals
             If radMainMassCritYes.Checked = True Then
@@ -492,18 +492,18 @@ Public Class frmDamage
                 Case 1, 3, 4, 6, 9
                     'average damage of an offhand massive critical
                     If radOffMassCritYes.Checked = True Then
-                        oimievdam = CInt(txtOffMassCritLow.Text)
-                        oimievcritdam = CInt(txtOffMassCritHigh.Text)
-                        oicrdam = ((oimievcritdam - oimievdam) / 2) + oimievdam
+                        omasslow = CInt(txtOffMassCritLow.Text)
+                        omasshigh = CInt(txtOffMassCritHigh.Text)
+                        omassavdam = ((omasshigh - omasslow) / 2) + omasslow
 
-                        If oimievdam = oimievcritdam Then
-                            oicrdam = oimievcritdam
+                        If omasslow = omasshigh Then
+                            omassavdam = omasshigh
                         End If
                     End If
 
                 Case 2, 7
                     ' if main hand critical then offhand critical does mainhand critical damage
-                    oicrdam = mmassavdam
+                    omassavdam = mmassavdam
             End Select
 
             ' makashi
@@ -535,21 +535,21 @@ Public Class frmDamage
             'offhand crit modifier
             Select Case cboWeaponType.SelectedIndex
                 Case 1, 3, 4, 6, 9
-                    oighost = CInt(txtOffCritMod.Text)
+                    ocritmod = CInt(txtOffCritMod.Text)
                     'for offhand crit mod; shiens:
                     If cboSaberForm.Text = "Shien" Then
-                        oighost = oighost + 1
+                        ocritmod = ocritmod + 1
                     End If
                     If radKotorII.Checked = True Then
                         Select Case cboSpecialAttack.Text
                             Case "Master Power Attack", "Master Power Blast"
-                                oighost = oighost + 1
+                                ocritmod = ocritmod + 1
                         End Select
                     End If
                 Case 2, 7
                     ' This copies mcritmod after the Shien and KotOR II bumps above, so for
                     ' double-bladed types those steps must stay before this line.
-                    oighost = mcritmod
+                    ocritmod = mcritmod
 
             End Select
 
@@ -584,9 +584,9 @@ Public Class frmDamage
                 Case 1, 2, 3, 4, 6, 7, 9
 
                     'determining the average offhanddamage
-                    oicritdiff = CInt(txtOffHigh.Text)
-                    oimievecritdamdiff = CInt(txtOffLow.Text)
-                    oicritmoddiff = ((oicritdiff - oimievecritdamdiff) / 2) + oimievecritdamdiff
+                    ohigh = CInt(txtOffHigh.Text)
+                    olow = CInt(txtOffLow.Text)
+                    oavdam = ((ohigh - olow) / 2) + olow
 
             End Select
 
@@ -594,17 +594,17 @@ Public Class frmDamage
             mhanddam = attacksperround * (mnocritchance * (mavdam + abilitybon + formbon) + mcritchance * (mcritmod * (mavdam + abilitybon + formbon) + mmassavdam) + cr)
 
             'offhand damage
-            oavoicrdam = mafoffdam * (oicritmoddiff + abilitybon + formbon) + avemafdam * (oighost * (oicritmoddiff + abilitybon + formbon) + oicrdam) + cr
+            ohanddam = onocritchance * (oavdam + abilitybon + formbon) + ocritchance * (ocritmod * (oavdam + abilitybon + formbon) + omassavdam) + cr
             ' Single-weapon types drop the offhand result, including its copy of the sneak damage,
             ' so sneak is then counted only once, inside mhanddam.
             Select Case cboWeaponType.SelectedIndex
                 ' no offhand...:
                 Case 0, 5, 8, 10
-                    oavoicrdam = 0
+                    ohanddam = 0
             End Select
 
             'Totaldamage = first wepon + second weapon.  
-            cr = mhanddam + oavoicrdam
+            cr = mhanddam + ohanddam
 
             ' Example: damage 2-16 (average 9), threat 19 (chance 0.10), modifier 2, no bonuses,
             ' attacksperround 1 gives 0.85 * 9 + 0.10 * 18 = 9.45, which as a Double is 9.4499...,

@@ -281,7 +281,7 @@ Public Class frmDamage
             Dim mavdam, mmassavdam, cr, mhanddam As Double
 
             'off hand variables
-            Dim othreat As Object
+            Dim othreat As Integer
             Dim othreatchance, omassavdam, ohanddam, oavdam As Double
             Dim ohigh, olow, omasslow, omasshigh, ocritmod As Integer
 

@@ -255,9 +255,9 @@ Public Class frmDamage
     End Sub
 
     Private Sub txtMainLow_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMainLow.KeyPress, txtMainHigh.KeyPress, txtMainThreat.KeyPress, txtMainCritMod.KeyPress, txtMainMassCritLow.KeyPress, txtMainMassCritHigh.KeyPress, txtOffLow.KeyPress, txtOffCritMod.KeyPress, txtOffHigh.KeyPress, txtOffThreat.KeyPress, txtOffMassCritLow.KeyPress, txtOffMassCritHigh.KeyPress, txtSneak.KeyPress
-        ' Only digits 0-9 and backspace (8) get through, so a typed value always parses with CInt,
+        ' Only digits 0-9 and backspace get through, so a typed value always parses with CInt,
         ' and MaxLength keeps it small.
-        If (e.KeyChar < Microsoft.VisualBasic.ChrW(48) Or e.KeyChar > Microsoft.VisualBasic.ChrW(57)) And Microsoft.VisualBasic.ChrW(8) <> e.KeyChar Then _
+        If (e.KeyChar < Microsoft.VisualBasic.ChrW(48) Or e.KeyChar > Microsoft.VisualBasic.ChrW(57)) And ControlChars.Back <> e.KeyChar Then _
             e.Handled = True
     End Sub
 
